@@ -41,6 +41,7 @@ Module Module1
         Form1.NumericUpDown4.Value = My.Settings.gyonai
         Form1.NumericUpDown3.Value = My.Settings.gyosu
         Form1.NumericUpDown7.Value = My.Settings.m_left
+        Form1.NumericUpDown8.Value = My.Settings.m_right
         Form1.NumericUpDown6.Value = My.Settings.m_top
         Form1.NumericUpDown5.Value = My.Settings.m_foot
         Form1.NumericUpDown2.Value = My.Settings.sc_height
@@ -61,6 +62,14 @@ Module Module1
         Form1.CheckBox1.Checked = My.Settings.pageprint
         foldformat = My.Settings.foldformat
         fileformat = My.Settings.fileformat
+        valiable_Read()
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads the globals from Form1's controls; the output calls it too before it starts.
+    ''' </summary>
+    Public Sub valiable_Read()
 
         ' Read from the controls, not My.Settings, so the globals match what the form shows.
         gyonai = Form1.NumericUpDown4.Value
@@ -73,6 +82,7 @@ Module Module1
         gyo_ivl = 0
         sc_height = Form1.NumericUpDown2.Value
         sc_width = Form1.NumericUpDown1.Value
+        bunkatsu = Form1.NumericUpDown9.Value
         Form1.TextBox1.Text = savefolder
         pos = 1
 
